@@ -26,11 +26,11 @@ Public Class Beheer
             Return Application.StartupPath & "\resources\bedrijven\" & url
         Else
             Try
-                Dim request As WebRequest = WebRequest.Create("https://www.google.com/s2/favicons?sz=16&domain=" & url)
+                Dim request As WebRequest = WebRequest.Create(My.Settings.FaviconUrl & url)
                 Using stream = request.GetResponse().GetResponseStream()
                     Dim img As Image = Image.FromStream(stream)
                     Dim bmp As Bitmap = New Bitmap(img)
-                    bmp.Save(Application.StartupPath & "\resources\bedrijven\" & bedrijf & ".ico")
+                    bmp.Save((Application.StartupPath & "\resources\bedrijven\" & bedrijf & ".ico").Replace("\"c, IO.Path.DirectorySeparatorChar))
                     bmp.Dispose()
                 End Using
                 Return Application.StartupPath & "\resources\bedrijven\" & bedrijf & ".ico"
@@ -238,6 +238,7 @@ Public Class Beheer
         ' Only documents under the current user's own folder, including subfolders, are loaded.
         Dim directory As String = Application.StartupPath & "\Documenten\" & My.Settings.Gebruiker
         Dim datatags As New List(Of String)
+        ListViewEx2.Items.Clear()
         If System.IO.Directory.Exists(directory) Then
             'json
             For Each foundFile As FileInfo In New DirectoryInfo(directory).GetFiles("*.json", SearchOption.AllDirectories)
@@ -248,7 +249,7 @@ Public Class Beheer
                 ' Tags are split on commas without trimming, so "a, b" yields " b" as a tag
                 ' distinct from "b". Every document file must have Tags set, or Split throws here.
                 Dim words As String() = datacsv.Split(New Char() {","c})
-                For Each val In words
+                For Each val As String In words
                     If datatags.Contains(val) = False Then
                         datatags.Add(val)
                         ListViewEx2.Items.Add(val)
@@ -272,12 +273,12 @@ Public Class Beheer
             ' "Acme". Documents show this icon only when their Bedrijf field equals that key
             ' exactly.
             Dim onlynaam As String = naam.Split("."c)(0)
-            Dim filecontents As String = System.IO.File.ReadAllText(Application.StartupPath & "\Bedrijven\" & naam)
+            Dim filecontents As String = System.IO.File.ReadAllText(Application.StartupPath & "\bedrijven\" & naam)
             Dim named As Bedrijf = JsonConvert.DeserializeObject(Of Bedrijf)(filecontents)
             If named.Icoon <> "" Then
                 ' Image.FromFile keeps the icon file open while the image is in use.
-                bedrijvenpics.Images.Add(onlynaam, Image.FromFile(named.Icoon))
-                Resultaten.BedrijvenPics.Images.Add(onlynaam, Image.FromFile(named.Icoon))
+                bedrijvenpics.Images.Add(onlynaam, Image.FromFile(named.Icoon.Replace("\"c, IO.Path.DirectorySeparatorChar)))
+                Resultaten.BedrijvenPics.Images.Add(onlynaam, Image.FromFile(named.Icoon.Replace("\"c, IO.Path.DirectorySeparatorChar)))
             Else
                 Dim website As String = named.BedrijfContact.Weburl
                 If website IsNot Nothing Then
@@ -285,16 +286,16 @@ Public Class Beheer
                     If iconurl Is Nothing Then
                         MessageBoxEx.EnableGlass = False
                         MessageBoxEx.Show("Whoops bedrijf met naam " & naam & " heeft geen icoontje of webadres ingesteld.")
-                        bedrijvenpics.Images.Add(onlynaam, Image.FromFile(Application.StartupPath & "\resources\question.png"))
-                        Resultaten.BedrijvenPics.Images.Add(onlynaam, Image.FromFile(Application.StartupPath & "\resources\question.png"))
+                        bedrijvenpics.Images.Add(onlynaam, Image.FromFile((Application.StartupPath & "\resources\question.png").Replace("\"c, IO.Path.DirectorySeparatorChar)))
+                        Resultaten.BedrijvenPics.Images.Add(onlynaam, Image.FromFile((Application.StartupPath & "\resources\question.png").Replace("\"c, IO.Path.DirectorySeparatorChar)))
                     Else
                         ' Writing the fetched icon path back into the company JSON means the next
                         ' start reads it from Icoon instead of fetching it again.
                         named.Icoon = iconurl
                         Dim serializedentrynew As String = JsonConvert.SerializeObject(named, Formatting.Indented)
-                        System.IO.File.WriteAllText(Application.StartupPath & "\Bedrijven\" & naam, serializedentrynew)
-                        bedrijvenpics.Images.Add(onlynaam, Image.FromFile(iconurl))
-                        Resultaten.BedrijvenPics.Images.Add(onlynaam, Image.FromFile(iconurl))
+                        System.IO.File.WriteAllText(Application.StartupPath & "\bedrijven\" & naam, serializedentrynew)
+                        bedrijvenpics.Images.Add(onlynaam, Image.FromFile(iconurl.Replace("\"c, IO.Path.DirectorySeparatorChar)))
+                        Resultaten.BedrijvenPics.Images.Add(onlynaam, Image.FromFile(iconurl.Replace("\"c, IO.Path.DirectorySeparatorChar)))
                     End If
                 End If
             End If
@@ -484,8 +485,8 @@ Public Class Beheer
     Private Async Sub Beheer_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' getlogo saves downloaded icons into this folder, so it must exist before laadbedrijven
         ' runs.
-        If Not System.IO.Directory.Exists(Application.StartupPath & "\Resources\bedrijven") Then
-            System.IO.Directory.CreateDirectory(Application.StartupPath & "\Resources\bedrijven")
+        If Not System.IO.Directory.Exists(Application.StartupPath & "\resources\bedrijven") Then
+            System.IO.Directory.CreateDirectory(Application.StartupPath & "\resources\bedrijven")
         End If
         Dim unpacktask As New List(Of Task)
         unpacktask.Add(Task.Run(AddressOf unpackall))

@@ -12,12 +12,12 @@ Public Class Resultaten
             Dim achternaam As String = foundFiles.Name
             ' The key is the text before the first dot, e.g. "acme.v2.json" gives "acme".
             Dim index As String = achternaam.Split(New Char() {"."c})(0)
-            Dim bedrijfscontent As String = File.ReadAllText(Application.StartupPath + "\Bedrijven\" + achternaam)
+            Dim bedrijfscontent As String = File.ReadAllText(Application.StartupPath + "\bedrijven\" + achternaam)
             Dim bedrijfGegevens As Bedrijf = JsonConvert.DeserializeObject(Of Bedrijf)(bedrijfscontent)
             If bedrijfGegevens.Icoon Is "" Then
                 ' GEEN iCOON
             Else
-                BedrijvenPics.Images.Add(index, Image.FromFile(bedrijfGegevens.Icoon))
+                BedrijvenPics.Images.Add(index, Image.FromFile(bedrijfGegevens.Icoon.Replace("\"c, IO.Path.DirectorySeparatorChar)))
 
             End If
         Next
@@ -80,7 +80,13 @@ Public Class Resultaten
         If ListViewEx1.SelectedItems.Count = 1 Then
 
             Try
-                Process.Start((ListViewEx1.SelectedItems(0).SubItems.Item(6).Text))
+                Dim pad As String = IO.Path.GetFullPath(ListViewEx1.SelectedItems(0).SubItems.Item(6).Text)
+                If Environment.OSVersion.Platform = PlatformID.Unix And File.Exists(pad) Then
+                    ' Mono opent een document niet zelf; xdg-open geeft het aan de viewer van het bureaublad.
+                    Process.Start("xdg-open", """" & pad & """")
+                Else
+                    Process.Start(pad)
+                End If
             Catch ex As Exception
                 DevComponents.DotNetBar.MessageBoxEx.EnableGlass = False
                 MessageBoxEx.Show("Kan dit bestand niet openen er is iets mis gegaan" + Environment.NewLine + "Mogelijk is het bestand verplaatst of verwijderd", "Fout bij openen!")
@@ -153,7 +159,7 @@ Public Class Resultaten
             documentToevoegen.TextBoxX3.Text = Beschrijving
             documentToevoegen.TextBoxX4.Text = Tags
             documentToevoegen.ComboBoxEx1.SelectedItem = DocType
-            documentToevoegen.ComboBoxEx2.SelectedText = Bedrijf
+            documentToevoegen.ComboBoxEx2.Text = Bedrijf
             Dim Bestanden As String()
             ' Each comma-separated entry becomes one row, and an empty cell still adds one empty
             ' row.

@@ -46,9 +46,9 @@ Public Class documentToevoegen
             ' If the target PDF already exists in the user's folder, no copy is made and only the
             ' JSON metadata beside it is rewritten. Only this path also shows and reloads
             ' Resultaten.
-            If File.Exists(Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + Path.GetFileNameWithoutExtension(quarantaine) + "\" + TextBoxX2.Text + ".pdf") Then
+            If File.Exists(Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text + "\" + TextBoxX2.Text + ".pdf") Then
                 Dim documentdata As DocumentData = New DocumentData
-                documentdata.Locatie = Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + Path.GetFileNameWithoutExtension(quarantaine) + "\" + TextBoxX2.Text + ".pdf"
+                documentdata.Locatie = Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text + "\" + TextBoxX2.Text + ".pdf"
                 documentdata.Naam = TextBoxX2.Text
                 documentdata.Datum = TextBoxX4.Text
                 documentdata.Beschrijving = TextBoxX3.Text
@@ -66,7 +66,7 @@ Public Class documentToevoegen
                 documentdata.Tags = tagsstring
                 documentdata.Type = ComboBoxEx2.SelectedItem.ToString
                 Dim jsonstring As String = JsonConvert.SerializeObject(documentdata)
-                File.WriteAllText(Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + Path.GetFileNameWithoutExtension(quarantaine) + "\" + TextBoxX2.Text + ".json", jsonstring) 'documentdata wegschrijven
+                File.WriteAllText(Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text + "\" + TextBoxX2.Text + ".json", jsonstring) 'documentdata wegschrijven
                 Beheer.loaddocuments() 'document lijst herladen
                 MessageBoxEx.Show("Document toegevoegt!", "Helemaal klaar!")
                 Resultaten.Show()
@@ -75,14 +75,14 @@ Public Class documentToevoegen
             Else
                 If File.Exists(quarantaine) Then
 
-                    ' The target folder is named after the source file without its extension, and
-                    ' the copy is named after TextBoxX2. So "C:\scan\a.pdf" named "x" becomes
-                    ' ...\Documenten\<user>\a\x.pdf. File.Copy fails if this folder is missing.
-                    My.Computer.FileSystem.CreateDirectory(Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + Path.GetFileNameWithoutExtension(quarantaine))
+                    ' The target folder and the copy are both named after TextBoxX2, the key that
+                    ' reload and Aanpassen look up. So "C:\scan\a.pdf" named "x" becomes
+                    ' ...\Documenten\<user>\x\x.pdf. File.Copy fails if this folder is missing.
+                    My.Computer.FileSystem.CreateDirectory(Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text)
                     Try
-                        File.Copy(quarantaine, Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + Path.GetFileNameWithoutExtension(quarantaine) + "\" + TextBoxX2.Text + ".pdf", True)
+                        File.Copy(quarantaine, Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text + "\" + TextBoxX2.Text + ".pdf", True)
                         Dim documentdata As DocumentData = New DocumentData
-                        documentdata.Locatie = Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + Path.GetFileNameWithoutExtension(quarantaine) + "\" + TextBoxX2.Text + ".pdf"
+                        documentdata.Locatie = Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text + "\" + TextBoxX2.Text + ".pdf"
                         documentdata.Naam = TextBoxX2.Text
                         documentdata.Datum = TextBoxX4.Text
                         documentdata.Beschrijving = TextBoxX3.Text
@@ -99,7 +99,7 @@ Public Class documentToevoegen
                         documentdata.Tags = tagsstring
                         documentdata.Type = ComboBoxEx2.SelectedItem.ToString
                         Dim jsonstring As String = JsonConvert.SerializeObject(documentdata)
-                        File.WriteAllText(Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + Path.GetFileNameWithoutExtension(quarantaine) + "\" + TextBoxX2.Text + ".json", jsonstring) 'documentdata wegschrijven
+                        File.WriteAllText(Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text + "\" + TextBoxX2.Text + ".json", jsonstring) 'documentdata wegschrijven
                         Beheer.loaddocuments() 'document lijst herladen
                         MessageBoxEx.Show("Document toegevoegt!", "Helemaal klaar!")
                         Me.Close()
