@@ -170,7 +170,17 @@ Public Class BeheerTests
         site.BeginGetContext(AddressOf ServeIcon, site)
         Dim service = Process.Start("mono", """" & Path.Combine(Ui.Folder, "FaviconService.exe") & """ 47812")
         Try
-            Threading.Thread.Sleep(1500)
+            ' Waits until the stand-in takes connections.
+            Dim until As DateTime = DateTime.Now.AddSeconds(15)
+            Do
+                Try
+                    Using New Net.Sockets.TcpClient("127.0.0.1", 47812)
+                    End Using
+                    Exit Do
+                Catch ex As Net.Sockets.SocketException When DateTime.Now < until
+                    Threading.Thread.Sleep(100)
+                End Try
+            Loop
             GARDELIN.My.Settings("FaviconUrl") = "http://127.0.0.1:47812/?sz=16&domain="
             Ui.Company("Metfavicon", weburl:="127.0.0.1:47811")
             Ui.Company("Zonder", weburl:="127.0.0.1:47813")
