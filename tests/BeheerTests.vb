@@ -62,10 +62,10 @@ Public Class BeheerTests
                    beheer.ButtonX5.PerformClick()
                    pick(beheer.ListViewEx4, "Bouw")
                    beheer.ButtonX1.PerformClick()
-                   Assert.Equal({"C"}, Ui.Rows().Select(Function(r) r.Split("|"c)(2)))
+                   Assert.Equal({"C"}, Ui.Names())
                    beheer.ButtonX6.PerformClick()
                    beheer.ButtonX1.PerformClick()
-                   Assert.Equal({"B", "C"}, Ui.Rows().Select(Function(r) r.Split("|"c)(2)).OrderBy(Function(t) t))
+                   Assert.Equal({"B", "C"}, Ui.Names().OrderBy(Function(t) t))
                    beheer.ButtonX7.PerformClick()
                    Assert.Equal(0, beheer.ListViewEx2.SelectedItems.Count + beheer.ListViewEx3.SelectedItems.Count + beheer.ListViewEx4.SelectedItems.Count)
                End Sub)
@@ -81,13 +81,13 @@ Public Class BeheerTests
                    beheer.SuperTabControl1.SelectedTabIndex = 2
                    beheer.TextBoxX1.Text = "overzicht"
                    beheer.ButtonX2.PerformClick()
-                   Assert.Equal({"Jaaroverzicht"}, Ui.Rows().Select(Function(r) r.Split("|"c)(2)))
+                   Assert.Equal({"Jaaroverzicht"}, Ui.Names())
                    beheer.TextBoxX2.Text = "12-2021"
                    beheer.ButtonX3.PerformClick()
-                   Assert.Equal({"Garantie"}, Ui.Rows().Select(Function(r) r.Split("|"c)(2)))
+                   Assert.Equal({"Garantie"}, Ui.Names())
                    beheer.TextBoxX3.Text = "Belasting"
                    beheer.ButtonX4.PerformClick()
-                   Assert.Equal({"Jaaroverzicht"}, Ui.Rows().Select(Function(r) r.Split("|"c)(2)))
+                   Assert.Equal({"Jaaroverzicht"}, Ui.Names())
                End Sub)
     End Sub
 
@@ -104,7 +104,7 @@ Public Class BeheerTests
                                 beheer.MetroTileItem7, beheer.MetroTileItem8, beheer.MetroTileItem9, beheer.MetroTileItem4}
                    For i = 0 To 7
                        tiles(i).RaiseClick()
-                       Assert.Equal({"Doc" & types(i)}, Ui.Rows().Select(Function(r) r.Split("|"c)(2)))
+                       Assert.Equal({"Doc" & types(i)}, Ui.Names())
                    Next
                End Sub)
     End Sub

@@ -97,7 +97,7 @@ Public Class DocumentTests
                    Ui.Forms.Resultaten.MetroTileItem2.RaiseClick()
                    Assert.Equal(2, Ui.Rows().Count)
                    Ui.Forms.Resultaten.MetroTileItem2.RaiseClick()
-                   Assert.Equal({"Twee"}, Ui.Rows().Select(Function(r) r.Split("|"c)(2)))
+                   Assert.Equal({"Twee"}, Ui.Names())
                    Assert.Equal("1 Documenten gevonden", Ui.Forms.Beheer.LabelItem1.Text)
                End Sub)
         Assert.Equal({Path.Combine(Stored, "Twee")}, Directory.GetDirectories(Stored))

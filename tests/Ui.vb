@@ -160,6 +160,11 @@ Friend NotInheritable Class Ui
             Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Take(6).Select(Function(s) s.Text))).ToList()
     End Function
 
+    ''' <summary>The Naam column of each row in Resultaten.</summary>
+    Public Shared Function Names() As IEnumerable(Of String)
+        Return Rows().Select(Function(r) r.Split("|"c)(2))
+    End Function
+
     Public Shared Sub SelectRow(naam As String)
         Forms.Resultaten.ListViewEx1.SelectedItems.Clear()
         Forms.Resultaten.ListViewEx1.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(2).Text = naam).Selected = True
