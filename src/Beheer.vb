@@ -32,6 +32,7 @@ Public Class Beheer
                     Dim bmp As Bitmap = New Bitmap(img)
                     bmp.Save((Application.StartupPath & "\resources\bedrijven\" & bedrijf & ".ico").Replace("\"c, IO.Path.DirectorySeparatorChar))
                     bmp.Dispose()
+                    img.Dispose()
                 End Using
                 Return Application.StartupPath & "\resources\bedrijven\" & bedrijf & ".ico"
             Catch ex As Exception
@@ -439,9 +440,9 @@ Public Class Beheer
         shuttingdown.Show()
     End Sub
     Private Sub ButtonItem5_Click(sender As Object, e As EventArgs) Handles ButtonItem5.Click
-        ' founddocuments is Nothing until Load has finished, so this needs loaddocuments to have
-        ' run.
-        If founddocuments.Count > 0 Then
+        ' founddocuments is Nothing until Load has finished; a click before that gets the same
+        ' message as an empty list.
+        If founddocuments IsNot Nothing AndAlso founddocuments.Count > 0 Then
             If Resultaten.ListViewEx1.Items.Count > 0 Then
                 Resultaten.ListViewEx1.Items.Clear()
             End If

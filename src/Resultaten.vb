@@ -14,7 +14,7 @@ Public Class Resultaten
             Dim index As String = achternaam.Split(New Char() {"."c})(0)
             Dim bedrijfscontent As String = File.ReadAllText(Application.StartupPath + "\bedrijven\" + achternaam)
             Dim bedrijfGegevens As Bedrijf = JsonConvert.DeserializeObject(Of Bedrijf)(bedrijfscontent)
-            If bedrijfGegevens.Icoon Is "" Then
+            If bedrijfGegevens.Icoon = "" Then
                 ' GEEN iCOON
             Else
                 BedrijvenPics.Images.Add(index, Image.FromFile(bedrijfGegevens.Icoon.Replace("\"c, IO.Path.DirectorySeparatorChar)))
@@ -72,6 +72,8 @@ Public Class Resultaten
         Dim DOCPRINTJED = pdfDocument.CreatePrintDocument()
         ' This prints on the default printer; no print dialog is shown.
         DOCPRINTJED.Print()
+        DOCPRINTJED.Dispose()
+        pdfDocument.Dispose()
         Return Nothing
     End Function
 
@@ -140,12 +142,12 @@ Public Class Resultaten
         If ListViewEx1.SelectedItems.Count = 1 Then
             GeselecteerdDocument = ListViewEx1.SelectedItems(0)
 
-            Dim DocType As String = GeselecteerdDocument.Text
-            Dim Bedrijf As String = GeselecteerdDocument.SubItems(1).Text
-            Dim Tags As String = GeselecteerdDocument.SubItems(4).Text
+            Dim Bedrijf As String = GeselecteerdDocument.Text
+            Dim DocType As String = GeselecteerdDocument.SubItems(1).Text
+            Dim Datum As String = GeselecteerdDocument.SubItems(4).Text
             Dim Beschrijving As String = GeselecteerdDocument.SubItems(3).Text
             Dim Naam As String = GeselecteerdDocument.SubItems(2).Text
-            Dim BatchBestanden As String = GeselecteerdDocument.SubItems(5).Text
+            Dim Tags As String = GeselecteerdDocument.SubItems(5).Text
             Dim DocumentPad As String = GeselecteerdDocument.SubItems(6).Text
 
             documentToevoegen.Show()
@@ -157,13 +159,13 @@ Public Class Resultaten
             documentToevoegen.TextBoxX2.Text = Naam
             documentToevoegen.TextBoxX2.Enabled = False
             documentToevoegen.TextBoxX3.Text = Beschrijving
-            documentToevoegen.TextBoxX4.Text = Tags
-            documentToevoegen.ComboBoxEx1.SelectedItem = DocType
-            documentToevoegen.ComboBoxEx2.Text = Bedrijf
+            documentToevoegen.TextBoxX4.Text = Datum
+            documentToevoegen.ComboBoxEx1.SelectedItem = Bedrijf
+            documentToevoegen.ComboBoxEx2.Text = DocType
             Dim Bestanden As String()
             ' Each comma-separated entry becomes one row, and an empty cell still adds one empty
             ' row.
-            Bestanden = BatchBestanden.Split(","c)
+            Bestanden = Tags.Split(","c)
             For Each Bestand In Bestanden
                 documentToevoegen.ListViewEx1.Items.Add(Bestand)
             Next

@@ -24,8 +24,8 @@ Public Class multitoevoegen
     End Sub
 
     Private Sub ButtonX4_Click(sender As Object, e As EventArgs) Handles ButtonX4.Click
-        ' The import needs a chosen folder and at least one tag.
-        If (TextBoxX1.Text.Length > 0 And ListViewEx1.Items.Count > 0) Then
+        ' The import needs a chosen folder, at least one tag and a type.
+        If (TextBoxX1.Text.Length > 0 And ListViewEx1.Items.Count > 0 And ComboBoxEx2.SelectedItem IsNot Nothing) Then
             Dim path As String = TextBoxX1.Text
             If (Directory.Exists(path)) Then
 

@@ -112,9 +112,14 @@ Public Class BeheerTests
     <Fact>
     Public Sub All_documents_shows_every_document_or_says_there_are_none()
         Ui.Run(Sub()
-                   Ui.LogIn("admin", "admin1234")
+                   ' Clicked before Load has unpacked and read any documents.
+                   Ui.Forms.Login.Show()
+                   Ui.Forms.Login.TextBoxX1.Text = "admin"
+                   Ui.Forms.Login.TextBoxX2.Text = "admin1234"
+                   Ui.Forms.Login.ButtonX1.PerformClick()
                    Ui.Forms.Beheer.ButtonItem5.RaiseClick()
                    Assert.Contains("Opdracht mislukt!: Er zijn nog geen documenten om weer tegeven", Ui.Shown)
+                   Ui.WaitFor(AddressOf Ui.Loaded)
                End Sub)
         Ui.Document("Een", "Facturen", "Acme", "x")
         Ui.Document("Twee", "Offertes", "Bouw", "y")
@@ -129,7 +134,7 @@ Public Class BeheerTests
     <Fact>
     Public Sub Double_clicking_a_company_shows_its_documents()
         Ui.Company("Acme")
-        Ui.Company("Bouw")
+        Ui.Company("Bouw", icoon:=Nothing)
         Ui.Document("Een", "Facturen", "Acme", "x")
         Ui.Document("Twee", "Offertes", "Bouw", "y")
         Ui.Run(Sub()

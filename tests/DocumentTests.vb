@@ -57,6 +57,8 @@ Public Class DocumentTests
                    form.TextBoxX1.Text = map
                    Ui.Answers.Enqueue({"OK", "scan"})
                    form.ButtonX2.PerformClick()
+                   form.ButtonX4.PerformClick()
+                   Assert.False(Directory.Exists(Stored), "imported without a type")
                    form.ComboBoxEx2.SelectedIndex = 0
                    form.ButtonX4.PerformClick()
                    Assert.Equal("2 Documenten gevonden", Ui.Forms.Beheer.LabelItem1.Text)

@@ -146,7 +146,7 @@ Friend NotInheritable Class Ui
         WaitFor(Function() Forms.Beheer.Visible AndAlso Loaded())
     End Sub
 
-    Private Shared Function Loaded() As Boolean
+    Public Shared Function Loaded() As Boolean
         Return GetType(Beheer).GetField("founddocuments", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Forms.Beheer) IsNot Nothing
     End Function
 

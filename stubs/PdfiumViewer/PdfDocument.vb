@@ -9,6 +9,7 @@ Imports System.Text.RegularExpressions
 Namespace PdfiumViewer
 
     Public Class PdfDocument
+        Implements IDisposable
         Private ReadOnly bestand As String
         Private ReadOnly paginas As Integer
 
@@ -27,6 +28,10 @@ Namespace PdfiumViewer
         Public Function CreatePrintDocument() As PdfPrintDocument
             Return New PdfPrintDocument(bestand, paginas)
         End Function
+
+        ''' <summary>Load reads the file whole and keeps it closed, so nothing is held to release.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class PdfPrintDocument
