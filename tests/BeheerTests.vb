@@ -12,10 +12,7 @@ Public Class BeheerTests
     <Fact>
     Public Sub Login_lets_the_shipped_administrator_in_and_refuses_a_wrong_password()
         Ui.Run(Sub()
-                   Ui.Forms.Login.Show()
-                   Ui.Forms.Login.TextBoxX1.Text = "admin"
-                   Ui.Forms.Login.TextBoxX2.Text = "fout"
-                   Ui.Forms.Login.ButtonX1.PerformClick()
+                   Ui.SubmitLogin("admin", "fout")
                    Assert.Contains("Inloggen mislukt: De gebruikersnaam of het wachtwoord klopt niet", Ui.Shown)
                    Assert.False(Ui.Forms.Beheer.Visible)
                    Ui.LogIn("admin", "admin1234")
@@ -113,10 +110,7 @@ Public Class BeheerTests
     Public Sub All_documents_shows_every_document_or_says_there_are_none()
         Ui.Run(Sub()
                    ' Clicked before Load has unpacked and read any documents.
-                   Ui.Forms.Login.Show()
-                   Ui.Forms.Login.TextBoxX1.Text = "admin"
-                   Ui.Forms.Login.TextBoxX2.Text = "admin1234"
-                   Ui.Forms.Login.ButtonX1.PerformClick()
+                   Ui.SubmitLogin("admin", "admin1234")
                    Ui.Forms.Beheer.ButtonItem5.RaiseClick()
                    Assert.Contains("Opdracht mislukt!: Er zijn nog geen documenten om weer tegeven", Ui.Shown)
                    Ui.WaitFor(AddressOf Ui.Loaded)

@@ -14,10 +14,7 @@ Public Class SystemTests
         Dim ok As Boolean
         Ui.Quit()
         Ui.Run(Sub()
-                   Ui.Forms.Login.Show()
-                   Ui.Forms.Login.TextBoxX1.Text = naam
-                   Ui.Forms.Login.TextBoxX2.Text = wachtwoord
-                   Ui.Forms.Login.ButtonX1.PerformClick()
+                   Ui.SubmitLogin(naam, wachtwoord)
                    ok = Ui.Forms.Beheer.Visible
                End Sub)
         Return ok

@@ -137,12 +137,17 @@ Friend NotInheritable Class Ui
         Assert.True(condition(), "timed out")
     End Sub
 
-    ''' <summary>Logs in through the login form and waits until Beheer has loaded.</summary>
-    Public Shared Sub LogIn(naam As String, wachtwoord As String)
+    ''' <summary>Fills in the login form and clicks its button, without waiting for Beheer.</summary>
+    Public Shared Sub SubmitLogin(naam As String, wachtwoord As String)
         Forms.Login.Show()
         Forms.Login.TextBoxX1.Text = naam
         Forms.Login.TextBoxX2.Text = wachtwoord
         Forms.Login.ButtonX1.PerformClick()
+    End Sub
+
+    ''' <summary>Logs in through the login form and waits until Beheer has loaded.</summary>
+    Public Shared Sub LogIn(naam As String, wachtwoord As String)
+        SubmitLogin(naam, wachtwoord)
         WaitFor(Function() Forms.Beheer.Visible AndAlso Loaded())
     End Sub
 
