@@ -8,23 +8,23 @@ Public Class Resultaten
 
     Private Sub Resultaten_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        For Each foundFiles As FileInfo In (New DirectoryInfo(Application.StartupPath + "\bedrijven")).GetFiles("*.json", SearchOption.TopDirectoryOnly)
-            Dim achternaam As String = foundFiles.Name
+        For Each foundFile As FileInfo In (New DirectoryInfo(Application.StartupPath + "\bedrijven")).GetFiles("*.json", SearchOption.TopDirectoryOnly)
+            Dim naam As String = foundFile.Name
             ' The key is the text before the first dot, e.g. "acme.v2.json" gives "acme".
-            Dim index As String = achternaam.Split(New Char() {"."c})(0)
-            Dim bedrijfscontent As String = File.ReadAllText(Application.StartupPath + "\bedrijven\" + achternaam)
+            Dim onlynaam As String = naam.Split(New Char() {"."c})(0)
+            Dim bedrijfscontent As String = File.ReadAllText(Application.StartupPath + "\bedrijven\" + naam)
             Dim bedrijfGegevens As Bedrijf = JsonConvert.DeserializeObject(Of Bedrijf)(bedrijfscontent)
             If bedrijfGegevens.Icoon = "" Then
                 ' GEEN iCOON
             Else
-                BedrijvenPics.Images.Add(index, Image.FromFile(bedrijfGegevens.Icoon.Replace("\"c, IO.Path.DirectorySeparatorChar)))
+                BedrijvenPics.Images.Add(onlynaam, Image.FromFile(bedrijfGegevens.Icoon.Replace("\"c, IO.Path.DirectorySeparatorChar)))
 
             End If
         Next
     End Sub
 
     Function reload()
-        Dim BedrijfsLijst As List(Of ListViewItem) = New List(Of ListViewItem)
+        Dim Rijen As List(Of ListViewItem) = New List(Of ListViewItem)
         For Each item As ListViewItem In ListViewEx1.Items
             ' The Naam column is both the folder name and the JSON file name under the user's
             ' Documenten folder, so a renamed document will not be found here.
@@ -42,12 +42,12 @@ Public Class Resultaten
             ' Bedrijf value matches that file name prefix.
             ToeTeVoegen.ImageKey = bestand.Bedrijf
 
-            BedrijfsLijst.Add(ToeTeVoegen)
+            Rijen.Add(ToeTeVoegen)
         Next
         ' The new items are built from the current rows first, because clearing before the loop
         ' would leave nothing to rebuild from.
         ListViewEx1.Items.Clear()
-        For Each items In BedrijfsLijst
+        For Each items In Rijen
             ListViewEx1.Items.Add(items)
         Next
         BringToFront()
@@ -67,12 +67,11 @@ Public Class Resultaten
     End Sub
 
     Function printfile(file As String)
-        Dim file_path As String = file
-        Dim pdfDocument As PdfDocument = PdfDocument.Load(file_path)
-        Dim DOCPRINTJED = pdfDocument.CreatePrintDocument()
+        Dim pdfDocument As PdfDocument = PdfDocument.Load(file)
+        Dim printDocument = pdfDocument.CreatePrintDocument()
         ' This prints on the default printer; no print dialog is shown.
-        DOCPRINTJED.Print()
-        DOCPRINTJED.Dispose()
+        printDocument.Print()
+        printDocument.Dispose()
         pdfDocument.Dispose()
         Return Nothing
     End Function
@@ -100,13 +99,13 @@ Public Class Resultaten
 
     Private Sub MetroTileItem4_Click(sender As Object, e As EventArgs) Handles MetroTileItem4.Click
         'Lijst Toevoegen
-        Dim x As New ListViewItem
+        Dim item As New ListViewItem
         ' The export list opens even when no row is selected.
         BatchLijst.Show()
         If ListViewEx1.SelectedItems.Count = 1 Then
-            x.Text = ListViewEx1.SelectedItems(0).SubItems.Item(2).Text
-            x.SubItems.Add(ListViewEx1.SelectedItems(0).SubItems.Item(6).Text)
-            BatchLijst.ListViewEx1.Items.Add(x)
+            item.Text = ListViewEx1.SelectedItems(0).SubItems.Item(2).Text
+            item.SubItems.Add(ListViewEx1.SelectedItems(0).SubItems.Item(6).Text)
+            BatchLijst.ListViewEx1.Items.Add(item)
         Else
             'NIKS GESELECTEERD
         End If
@@ -117,8 +116,8 @@ Public Class Resultaten
         'VERWIJDEREN
         If ListViewEx1.SelectedItems.Count = 1 Then
             DevComponents.DotNetBar.MessageBoxEx.EnableGlass = False
-            Dim OnregelmatigheidGevonden As DialogResult = MessageBoxEx.Show("Weet u dit zeker het kan niet ongedaan gemaakt worden", "Waarschuwing!", MessageBoxButtons.OKCancel)
-            If OnregelmatigheidGevonden = DialogResult.OK Then
+            Dim Antwoord As DialogResult = MessageBoxEx.Show("Weet u dit zeker het kan niet ongedaan gemaakt worden", "Waarschuwing!", MessageBoxButtons.OKCancel)
+            If Antwoord = DialogResult.OK Then
                 ' This deletes the whole folder holding the document, with everything in it.
                 Dim pad As String = System.IO.Path.GetDirectoryName(ListViewEx1.SelectedItems(0).SubItems.Item(6).Text)
                 Try
@@ -162,12 +161,12 @@ Public Class Resultaten
             documentToevoegen.TextBoxX4.Text = Datum
             documentToevoegen.ComboBoxEx1.SelectedItem = Bedrijf
             documentToevoegen.ComboBoxEx2.Text = DocType
-            Dim Bestanden As String()
+            Dim TagLijst As String()
             ' Each comma-separated entry becomes one row, and an empty cell still adds one empty
             ' row.
-            Bestanden = Tags.Split(","c)
-            For Each Bestand In Bestanden
-                documentToevoegen.ListViewEx1.Items.Add(Bestand)
+            TagLijst = Tags.Split(","c)
+            For Each TagNaam In TagLijst
+                documentToevoegen.ListViewEx1.Items.Add(TagNaam)
             Next
 
         End If
