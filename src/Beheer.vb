@@ -76,17 +76,17 @@ Public Class Beheer
     End Function
 
     Function zoekinbeschrijving(desc As String)
-        Dim selectedtypedocs As New List(Of DocumentData)
+        Dim selecteddocs As New List(Of DocumentData)
         If founddocuments IsNot Nothing Then
             For Each doc In founddocuments
                 If doc.Beschrijving.Contains(desc) Then
-                    selectedtypedocs.Add(doc)
+                    selecteddocs.Add(doc)
                 End If
             Next
             If Resultaten.ListViewEx1.Items.Count > 0 Then
                 Resultaten.ListViewEx1.Items.Clear()
             End If
-            For Each doc In selectedtypedocs
+            For Each doc In selecteddocs
                 Dim item As New ListViewItem
                 item.Text = doc.Bedrijf
                 item.SubItems.Add(doc.Type)
@@ -104,20 +104,20 @@ Public Class Beheer
     End Function
 
     Function zoekopdatum(datum As String)
-        Dim selectedtypedocs As New List(Of DocumentData)
+        Dim selecteddocs As New List(Of DocumentData)
         If founddocuments IsNot Nothing Then
             For Each doc In founddocuments
                 ' Dates are compared as text, so the input must use the stored format; a partial
                 ' value such as "12-1999" matches every day in that month. An empty box matches
                 ' every document.
                 If doc.Datum.Contains(datum) Then
-                    selectedtypedocs.Add(doc)
+                    selecteddocs.Add(doc)
                 End If
             Next
             If Resultaten.ListViewEx1.Items.Count > 0 Then
                 Resultaten.ListViewEx1.Items.Clear()
             End If
-            For Each doc In selectedtypedocs
+            For Each doc In selecteddocs
                 Dim item As New ListViewItem
                 item.Text = doc.Bedrijf
                 item.SubItems.Add(doc.Type)
@@ -135,17 +135,17 @@ Public Class Beheer
     End Function
 
     Function zoekopnaam(naam As String)
-        Dim selectedtypedocs As New List(Of DocumentData)
+        Dim selecteddocs As New List(Of DocumentData)
         If founddocuments IsNot Nothing Then
             For Each doc In founddocuments
                 If doc.Naam.Contains(naam) Then
-                    selectedtypedocs.Add(doc)
+                    selecteddocs.Add(doc)
                 End If
             Next
             If Resultaten.ListViewEx1.Items.Count > 0 Then
                 Resultaten.ListViewEx1.Items.Clear()
             End If
-            For Each doc In selectedtypedocs
+            For Each doc In selecteddocs
                 Dim item As New ListViewItem
                 item.Text = doc.Bedrijf
                 item.SubItems.Add(doc.Type)
@@ -163,7 +163,7 @@ Public Class Beheer
     End Function
 
     Function finddocumentsbytagtypecomp()
-        Dim selectedtypedocs As New List(Of DocumentData)
+        Dim selecteddocs As New List(Of DocumentData)
         Dim istagsel As Boolean = False
         Dim istypesel As Boolean = False
         Dim iscompsel As Boolean = False
@@ -208,14 +208,14 @@ Public Class Beheer
 
 
                 If istagsel = True And istypesel = True And iscompsel = True Then
-                    selectedtypedocs.Add(doc)
+                    selecteddocs.Add(doc)
                 End If
 
             Next
             If Resultaten.ListViewEx1.Items.Count > 0 Then
                 Resultaten.ListViewEx1.Items.Clear()
             End If
-            For Each doc In selectedtypedocs
+            For Each doc In selecteddocs
                 Dim item As New ListViewItem
                 item.Text = doc.Bedrijf
                 item.SubItems.Add(doc.Type)
@@ -246,10 +246,9 @@ Public Class Beheer
                 Dim Contents As String = System.IO.File.ReadAllText(foundFile.FullName)
                 Dim doc As DocumentData = JsonConvert.DeserializeObject(Of DocumentData)(Contents)
                 founddocuments.Add(doc)
-                Dim datacsv As String = doc.Tags
                 ' Tags are split on commas without trimming, so "a, b" yields " b" as a tag
                 ' distinct from "b". Every document file must have Tags set, or Split throws here.
-                Dim words As String() = datacsv.Split(New Char() {","c})
+                Dim words As String() = doc.Tags.Split(New Char() {","c})
                 For Each val As String In words
                     If datatags.Contains(val) = False Then
                         datatags.Add(val)
@@ -275,13 +274,13 @@ Public Class Beheer
             ' exactly.
             Dim onlynaam As String = naam.Split("."c)(0)
             Dim filecontents As String = System.IO.File.ReadAllText(Application.StartupPath & "\bedrijven\" & naam)
-            Dim named As Bedrijf = JsonConvert.DeserializeObject(Of Bedrijf)(filecontents)
-            If named.Icoon <> "" Then
+            Dim bedrijfGegevens As Bedrijf = JsonConvert.DeserializeObject(Of Bedrijf)(filecontents)
+            If bedrijfGegevens.Icoon <> "" Then
                 ' Image.FromFile keeps the icon file open while the image is in use.
-                bedrijvenpics.Images.Add(onlynaam, Image.FromFile(named.Icoon.Replace("\"c, IO.Path.DirectorySeparatorChar)))
-                Resultaten.BedrijvenPics.Images.Add(onlynaam, Image.FromFile(named.Icoon.Replace("\"c, IO.Path.DirectorySeparatorChar)))
+                bedrijvenpics.Images.Add(onlynaam, Image.FromFile(bedrijfGegevens.Icoon.Replace("\"c, IO.Path.DirectorySeparatorChar)))
+                Resultaten.BedrijvenPics.Images.Add(onlynaam, Image.FromFile(bedrijfGegevens.Icoon.Replace("\"c, IO.Path.DirectorySeparatorChar)))
             Else
-                Dim website As String = named.BedrijfContact.Weburl
+                Dim website As String = bedrijfGegevens.BedrijfContact.Weburl
                 If website IsNot Nothing Then
                     Dim iconurl = getlogo(website, onlynaam)
                     If iconurl Is Nothing Then
@@ -292,8 +291,8 @@ Public Class Beheer
                     Else
                         ' Writing the fetched icon path back into the company JSON means the next
                         ' start reads it from Icoon instead of fetching it again.
-                        named.Icoon = iconurl
-                        Dim serializedentrynew As String = JsonConvert.SerializeObject(named, Formatting.Indented)
+                        bedrijfGegevens.Icoon = iconurl
+                        Dim serializedentrynew As String = JsonConvert.SerializeObject(bedrijfGegevens, Formatting.Indented)
                         System.IO.File.WriteAllText(Application.StartupPath & "\bedrijven\" & naam, serializedentrynew)
                         bedrijvenpics.Images.Add(onlynaam, Image.FromFile(iconurl.Replace("\"c, IO.Path.DirectorySeparatorChar)))
                         Resultaten.BedrijvenPics.Images.Add(onlynaam, Image.FromFile(iconurl.Replace("\"c, IO.Path.DirectorySeparatorChar)))
@@ -503,8 +502,8 @@ Public Class Beheer
     ''' Always returns True; its only purpose is to let Load await the unpacking.
     ''' </summary>
     Private Async Function unpackall() As Task(Of Boolean)
-        Dim unpacked As New QUARENEXPacker
-        Await Task.Run(AddressOf unpacked.unzipall)
+        Dim packer As New QUARENEXPacker
+        Await Task.Run(AddressOf packer.unzipall)
         Return True
     End Function
 
