@@ -42,7 +42,7 @@ Public Class documentToevoegen
         ' type box always has a selection because it is set on load. If anything is missing,
         ' nothing happens and no message is shown.
         If TextBoxX1.Text.Length > 0 And TextBoxX2.Text.Length > 0 And TextBoxX3.Text.Length > 0 And TextBoxX4.Text.Length > 0 And ListViewEx1.Items.Count > 0 And ComboBoxEx1.SelectedItem IsNot Nothing Then
-            Dim quarantaine As String = TextBoxX1.Text
+            Dim bronpad As String = TextBoxX1.Text
             ' If the target PDF already exists in the user's folder, no copy is made and only the
             ' JSON metadata beside it is rewritten. Only this path also shows and reloads
             ' Resultaten.
@@ -73,14 +73,14 @@ Public Class documentToevoegen
                 Resultaten.reload() 'resultaten lijst herladen
                 Me.Close()
             Else
-                If File.Exists(quarantaine) Then
+                If File.Exists(bronpad) Then
 
                     ' The target folder and the copy are both named after TextBoxX2, the key that
                     ' reload and Aanpassen look up. So "C:\scan\a.pdf" named "x" becomes
                     ' ...\Documenten\<user>\x\x.pdf. File.Copy fails if this folder is missing.
                     My.Computer.FileSystem.CreateDirectory(Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text)
                     Try
-                        File.Copy(quarantaine, Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text + "\" + TextBoxX2.Text + ".pdf", True)
+                        File.Copy(bronpad, Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text + "\" + TextBoxX2.Text + ".pdf", True)
                         Dim documentdata As DocumentData = New DocumentData
                         documentdata.Locatie = Application.StartupPath + "\Documenten\" + My.Settings.Gebruiker + "\" + TextBoxX2.Text + "\" + TextBoxX2.Text + ".pdf"
                         documentdata.Naam = TextBoxX2.Text
